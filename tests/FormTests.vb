@@ -15,6 +15,24 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub AnalyzeFile_CancelledDialogLeavesCountsEmpty()
+        Using form As New frmMain(), closer As New Timer()
+            form.Show()
+            closer.Interval = 500
+            AddHandler closer.Tick,
+                Sub()
+                    closer.Stop()
+                    For Each dialog As Form In Application.OpenForms
+                        If dialog IsNot form Then dialog.Close() : Exit For
+                    Next
+                End Sub
+            closer.Start()
+            CType(form.Controls("btnAnalyzeFile"), Button).PerformClick()
+            Assert.Equal("", form.Controls("lblCharacters").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Exit_ClosesForm()
         Dim form As New frmMain()
         form.Show()

@@ -21,7 +21,7 @@ Public Class frmMain
         ' A new StringProcessor on each click, so no text or counts carry over from an earlier
         ' analysis.
         Dim spText As New StringProcessor()
-        ofdCurrent.ShowDialog()
+        If ofdCurrent.ShowDialog() <> DialogResult.OK Then Exit Sub
         spText.OpenFile(ofdCurrent.FileName)
         lblCharacters.Text = spText.Characters
         lblWords.Text = spText.Words
