@@ -74,11 +74,8 @@ Public Class StringProcessor
             'And for outside use
             mstrString = Value
 
-            'Local copy of the string to analyse
-            Dim pessimistic As String = Value
-
             'Count words from string
-            intLength = pessimistic.Length
+            intLength = Value.Length
 
             'Check if it is an empty string
             If intLength > 0 Then
@@ -93,7 +90,7 @@ Public Class StringProcessor
             For intCount = 0 To intLength - 1
                 'Increment character count
                 mintCharacters += 1
-                strCharacter = pessimistic.Substring(intCount, 1)
+                strCharacter = Value.Substring(intCount, 1)
 
                 'If it's a space, count as a word
                 If strCharacter = " " Then
