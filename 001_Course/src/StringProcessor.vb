@@ -99,7 +99,7 @@ Public Class StringProcessor
                 End If
 
                 'If it's a tab, count as a word
-                If strCharacter = Convert.ToString(ControlChars.Tab) Then
+                If strCharacter = ControlChars.Tab Then
                     mintWords += 1
 
                 End If
@@ -111,7 +111,7 @@ Public Class StringProcessor
 
                 'Count Paragraphs
 
-                If strCharacter = Convert.ToString(ControlChars.Lf) Then
+                If strCharacter = ControlChars.Lf Then
                     ' Only line feeds count, so text with no Lf reports 0 paragraphs.
                     mintParagraphs += 1
 
